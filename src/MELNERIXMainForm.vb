@@ -1,7 +1,7 @@
 Option Strict Off
 Option Explicit On
 
-Imports za.Z0LIB
+Imports z0lib
 Imports za.KSP.MELNERIX
 
 Partial Friend Class MELNERIXMainForm
