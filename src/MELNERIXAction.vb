@@ -38,7 +38,6 @@ Friend Class MELNERIXAction
     ''' open the window.
     ''' </summary>
     Public Function startup() As Boolean
-        Dim lvcls_api As New z0api
         Dim lvstr_delfilesprg As String
         Dim lvstr_delfilesprgarg1 As String
         Dim lvstr_delfilesprgarg2 As String
