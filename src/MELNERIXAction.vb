@@ -54,8 +54,8 @@ Friend Class MELNERIXAction
         lvstr_curDir = lvstr_delfilesprg & " " & lvstr_rptpath & " " & lvstr_delfilesprgarg1 & " " & lvstr_delfilesprgarg2
 
         ' Obtem o diretorio de trabalho dos formularios de report
-        If lvcls_prop.getString("config", "rptworkpath", lvstr_rptpath, "", True) = False Then Return True
-        lvstr_curDir = lvstr_delfilesprg & " " & lvstr_rptpath & " " & lvstr_delfilesprgarg1 & " " & lvstr_delfilesprgarg2
+        If lvcls_prop.getString("config", "rptworkpath", lvstr_rptWorkPath, "", True) = False Then Return True
+        lvstr_curDir = lvstr_delfilesprg & " " & lvstr_rptWorkPath & " " & lvstr_delfilesprgarg1 & " " & lvstr_delfilesprgarg2
 
         Return True
     End Function
