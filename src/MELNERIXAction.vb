@@ -43,7 +43,7 @@ Friend Class MELNERIXAction
         Dim lvstr_delfilesprgarg2 As String
         Dim lvstr_rptWorkPath As String
         Dim lvstr_rptpath As String
-        Dim lvstr_curDir As String
+        Dim lvstr_delfilescmd As String
 
         ' Obtem o programa para apagar os arquivos temporarios de report
         If lvcls_prop.getString("config", "delfilesprg", lvstr_delfilesprg, "", True) = False Then Return True
@@ -51,11 +51,11 @@ Friend Class MELNERIXAction
         If lvcls_prop.getString("config", "delfilesprgarg2", lvstr_delfilesprgarg2, "", True) = False Then Return True
         If lvcls_prop.getString("config", "rptpath", lvstr_rptpath, "", True) = False Then Return True
         ' Program, report path and both arguments, joined by single spaces.
-        lvstr_curDir = lvstr_delfilesprg & " " & lvstr_rptpath & " " & lvstr_delfilesprgarg1 & " " & lvstr_delfilesprgarg2
+        lvstr_delfilescmd = lvstr_delfilesprg & " " & lvstr_rptpath & " " & lvstr_delfilesprgarg1 & " " & lvstr_delfilesprgarg2
 
         ' Obtem o diretorio de trabalho dos formularios de report
         If lvcls_prop.getString("config", "rptworkpath", lvstr_rptWorkPath, "", True) = False Then Return True
-        lvstr_curDir = lvstr_delfilesprg & " " & lvstr_rptWorkPath & " " & lvstr_delfilesprgarg1 & " " & lvstr_delfilesprgarg2
+        lvstr_delfilescmd = lvstr_delfilesprg & " " & lvstr_rptWorkPath & " " & lvstr_delfilesprgarg1 & " " & lvstr_delfilesprgarg2
 
         Return True
     End Function
