@@ -98,7 +98,7 @@ Friend Class MELNERIXAction
         lvstr_args = ""
         ' Arguments are passed only when there are exactly two entries. Any other count runs
         ' the program with none.
-        If vpstr_params.Length.Equals(2) = True Then lvstr_args = vpstr_params(1)
+        If vpstr_params.Length = 2 Then lvstr_args = vpstr_params(1)
         If lexecFunction(rpcls_form, lvstr_function, lvstr_args) = False Then Exit Function
         Return True
     End Function
