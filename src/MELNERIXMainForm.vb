@@ -14,7 +14,7 @@ Partial Friend Class MELNERIXMainForm
         init = False
         ' The z0form is created and registered only on the first call; later calls only rerun its
         ' init.
-        If lvcls_form Is Nothing = True Then
+        If lvcls_form Is Nothing Then
             lvcls_form = New z0form
             If MELNERIXMain.gvcls_thisApp.initFormMain(lvcls_form) = False Then
                 Exit Function
